@@ -54,10 +54,10 @@ Public Class Form1
                             ' Three-word row, produced only when both the second and third entries
                             ' are non-empty.
                             strSave &= TextBox1.Lines(iLoop1) & " " & TextBox2.Lines(iLoop2) & " " & TextBox3.Lines(iLoop3) & vbCrLf
-                        ElseIf TextBox2.Lines(iLoop2) <> "" Then
-                            ' An empty line in the third list falls through to a two-word row. If
-                            ' the third box holds blank lines, as a trailing newline creates, the
-                            ' same two-word row is repeated once per blank line for each pair.
+                        ElseIf TextBox2.Lines(iLoop2) <> "" And Array.IndexOf(TextBox3.Lines, "") = iLoop3 Then
+                            ' The first empty line in the third list falls through to a two-word
+                            ' row. Later blank lines, as trailing newlines create, add nothing, so
+                            ' each pair gets its two-word row once.
                             strSave &= TextBox1.Lines(iLoop1) & " " & TextBox2.Lines(iLoop2) & vbCrLf
                         End If
                     Next

@@ -48,6 +48,7 @@ Public Class Form1Tests
     <InlineData("A", "x" & vbCrLf & vbCrLf & "y", "", "A x" & vbCrLf & "A y" & vbCrLf)>
     <InlineData("A", "x" & vbCrLf & vbCrLf & "y", "1", "A x 1" & vbCrLf & "A y 1" & vbCrLf)>
     <InlineData("A", "x", "1" & vbCrLf & vbCrLf & "2", "A x 1" & vbCrLf & "A x" & vbCrLf & "A x 2" & vbCrLf)>
+    <InlineData("A", "x", "1" & vbCrLf & vbCrLf & vbCrLf, "A x 1" & vbCrLf & "A x" & vbCrLf)>
     Public Sub CombineBranches(first As String, second As String, third As String, expected As String)
         Assert.Equal(expected, Combine(first, second, third))
     End Sub
